@@ -3,9 +3,9 @@ Imports Microsoft.Win32.Registry
 Public Class frmHackingConsole
 
     Private Sub txtIO_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIO.TextChanged
-        ' The text is wiped once its length reaches MaxLength, so the scrolling log starts over
+        ' The text is wiped once its length reaches or passes MaxLength, so the scrolling log starts over
         ' instead of filling the box.
-        If txtIO.TextLength = txtIO.MaxLength Then
+        If txtIO.TextLength >= txtIO.MaxLength Then
             txtIO.Text = ""
         End If
     End Sub
@@ -110,6 +110,7 @@ Public Class frmHackingConsole
 
     Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer7.Tick
         Me.txtIO.AppendText(vbNewLine & "Checking Config...")
+        Me.txtIO.AppendText(vbNewLine & Me.setting1)
         Me.txtIO.AppendText(vbNewLine & Me.setting2)
         Me.txtIO.AppendText(vbNewLine & Me.setting3)
         Me.txtIO.AppendText(vbNewLine & Me.setting4)
@@ -151,6 +152,7 @@ Public Class frmHackingConsole
         End If
         ' The input is cleared whether or not the command matched.
         Me.txtSend.Text = ""
+        Me.txtSend.Focus()
     End Sub
 
     Private Sub LocalScan()
